@@ -176,5 +176,152 @@ Partial Public Class fMain
     Private Sub HelpToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HelpToolStripMenuItem.Click
         HelpDeskToolStripMenuItem_Click(sender, e)
     End Sub
+    Private Sub fMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+        bDeLoad_Click(sender, e)
+        DefaultPower_Click(DefaultPowerToolStripMenuItem1.DropDownItems(My.Settings.DefaultPower), e)
+        cmbPower.SelectedIndex = 0 : cmbTaskLimited.SelectedIndex = 0
+        tmrStart.Start() : tmrAct.Start()
+    End Sub
+    Private Sub fMain_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
+        X.Text = e.Location.X
+        Y.Text = e.Location.Y
+        sys.Enabled = False
+        Me.Cursor = Cursors.SizeAll
+    End Sub
+    Private Sub fMain_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseUp
+        If sys.Enabled = False Then
+            Me.Cursor = Cursors.Hand
+            Me.Left = Me.Left + (e.Location.X - X.Text)
+            Me.Top = Me.Top + (e.Location.Y - Y.Text)
+            sys.Enabled = True
+        End If
+    End Sub
+    Private Sub fMain_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+        ' The keys in the buttons' tooltips, in cmbPower's order: Sleep, Hibernate, Lock, Log off, Shutdown, Restart.
+        Dim task As Integer = "SHLGUR".IndexOf(e.KeyCode.ToString)
+        If e.Modifiers = Keys.None And task >= 0 Then RunPower(task)
+    End Sub
+    Private Sub RunPower(ByVal task As Integer)
+        ' forced is cleared by the first dialog that reads it, so a timed lock passes it on to the caution.
+        Dim unattended As Boolean = forced
+        accepted = False
+        fConfirm.Dispose()
+        fConfirm.lTask.Text = cmbPower.Items(task)
+        fConfirm.PicTask.BackgroundImage = DefaultPowerToolStripMenuItem1.DropDownItems(task).Image
+        fConfirm.ShowDialog()
+        If accepted = True And task = 2 And My.Settings.NoUseMsg = True Then
+            accepted = False : forced = unattended
+            fNoUse.Dispose() : fNoUse.ShowDialog()
+        End If
+        If accepted = True Then Shell(Choose(task + 1, "rundll32.exe powrprof.dll,SetSuspendState 0,1,0", "shutdown.exe -h", "rundll32.exe user32.dll,LockWorkStation", "shutdown.exe -l", "shutdown.exe -s -t 00", "shutdown.exe -r -t 00"), AppWinStyle.Hide)
+    End Sub
+    Private Sub bPower_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bSleep.Click, bHiber.Click, bLock.Click, bLogoff.Click, bShutdown.Click
+        RunPower(Array.IndexOf(New Button() {bSleep, bHiber, bLock, bLogoff, bShutdown}, sender))
+    End Sub
+    Private Sub bRestart_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bRestart.Click
+        RunPower(5)
+    End Sub
+    Private Sub bMain_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bMain.Click
+        RunPower(My.Settings.DefaultPower)
+    End Sub
+    Private Sub DefaultPower_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SleepToolStripMenuItem1.Click, HibernateToolStripMenuItem1.Click, LockToolStripMenuItem1.Click, LogOffToolStripMenuItem1.Click, ShutDownToolStripMenuItem1.Click, RestartToolStripMenuItem1.Click
+        bMenuClear_Click(sender, e)
+        sender.Checked = True
+        bMain.BackgroundImage = sender.Image
+        My.Settings.DefaultPower = DefaultPowerToolStripMenuItem1.DropDownItems.IndexOf(sender) : My.Settings.Save()
+    End Sub
+    Private Sub bMenuClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bMenuClear.Click
+        For Each item As ToolStripMenuItem In DefaultPowerToolStripMenuItem1.DropDownItems
+            item.Checked = False
+        Next
+    End Sub
+    Private Sub OptionsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OptionsToolStripMenuItem.Click
+        OptionsToolStripMenuItem.ShowDropDown()
+    End Sub
+    Private Sub SchedulePowerToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SchedulePowerToolStripMenuItem1.Click
+        Me.Height = 245 : PanelSchedule.BringToFront()
+    End Sub
+    Private Sub LimitedSesstionsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LimitedSesstionsToolStripMenuItem.Click
+        If My.Settings.LimitedNote = True Then fLimitedNote.Dispose() : fLimitedNote.ShowDialog()
+        Me.Height = 245 : PanelLimited.BringToFront()
+    End Sub
+    Private Sub bDeLoad_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bDeLoad.Click, Bcancel.Click, bLimCancel.Click, Button4.Click
+        ' The compact window shows the power buttons and the menu only.
+        Me.Height = 84
+    End Sub
+    Private Sub bLimited_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bLimited.Click, bSchedule.Click, bPW.Click, lTime.Click
+        Me.Height = 245 : PanelDisplay.BringToFront()
+    End Sub
+    Private Sub bConfigure_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bConfigure.Click
+        If bLimited.Visible = True Then PanelLimited.BringToFront() Else PanelSchedule.BringToFront()
+    End Sub
+    Private Sub bOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bOk.Click
+        tmrRemain.Stop() : tmrSchedule.Stop()
+        ' Index 0 is the Clock time tab, 1 the Remaining time tab.
+        If TabSchedule.SelectedIndex = 0 Then
+            ' A time that has passed today is the next day's.
+            tomorow = DPTime.Value.TimeOfDay <= Now.TimeOfDay
+            lCaption.Text = cmbPower.Text & " at " & DPTime.Value.ToLongTimeString
+            tmrSchedule_Tick(sender, e) : tmrSchedule.Start()
+        Else
+            hh = DPRemaining.Value.Hour : mm = DPRemaining.Value.Minute : ss = DPRemaining.Value.Second
+            lCaption.Text = cmbPower.Text & " after"
+            ShowTime() : tmrRemain.Start()
+        End If
+        bSchedule.Visible = True : bPW.Visible = chkPW.Checked : lTime.Visible = True
+        SchedulePowerToolStripMenuItem1.Enabled = False
+        LimitedSesstionsToolStripMenuItem.Enabled = False
+        PanelDisplay.BringToFront()
+    End Sub
+    Private Sub ShowTime()
+        lTime.Text = hh & ":" & Format(mm, "00") & ":" & Format(ss, "00")
+    End Sub
+    Private Sub tmrRemain_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tmrRemain.Tick
+        Dim left As Integer = hh * 3600 + mm * 60 + ss - 1
+        hh = left \ 3600 : mm = (left \ 60) Mod 60 : ss = left Mod 60
+        ShowTime()
+        If left <= 0 Then TimeUp()
+    End Sub
+    Private Sub tmrSchedule_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tmrSchedule.Tick
+        ' After midnight the next day's time is today's.
+        If tomorow = True And Now.TimeOfDay < DPTime.Value.TimeOfDay Then tomorow = False
+        Dim left As TimeSpan = DPTime.Value.TimeOfDay - Now.TimeOfDay
+        If tomorow = True Then left = left.Add(TimeSpan.FromDays(1))
+        hh = left.Hours : mm = left.Minutes : ss = left.Seconds
+        ShowTime()
+        If left.TotalSeconds <= 0 Then TimeUp()
+    End Sub
+    Private Sub TimeUp()
+        ' The timed task runs without the confirm dialog.
+        EndTask()
+        forced = True
+        RunPower(cmbPower.SelectedIndex)
+    End Sub
+    Private Function TaskProtected() As Boolean
+        If bLimited.Visible = True Then Return My.Settings.PWProtected
+        Return bSchedule.Visible And chkPW.Checked
+    End Function
+    Private Sub bStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bStop.Click
+        accepted = False
+        If TaskProtected() = True Then fPWEnter.Dispose() : fPWEnter.ShowDialog() Else accepted = True
+        If accepted = True Then
+            If bLimited.Visible = True Then My.Settings.Limited = False : My.Settings.Save()
+            EndTask()
+        End If
+    End Sub
+    Private Sub EndTask()
+        tmrRemain.Stop() : tmrSchedule.Stop()
+        bLimited.Visible = False : bSchedule.Visible = False : bPW.Visible = False : bLimRestart.Visible = False
+        bConfigure.Enabled = True
+        SchedulePowerToolStripMenuItem1.Enabled = True
+        LimitedSesstionsToolStripMenuItem.Enabled = True
+        bDeLoad_Click(Nothing, Nothing)
+    End Sub
+    Private Sub ExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
+        accepted = False
+        ' While a protected task runs, the program ends only after the password.
+        If TaskProtected() = True And (tmrRemain.Enabled Or tmrSchedule.Enabled) Then fPWEnter.Dispose() : fPWEnter.ShowDialog() Else accepted = True
+        If accepted = True Then Me.Close()
+    End Sub
 
 End Class

@@ -1,0 +1,47 @@
+Public Class fPassword
+
+    Private Sub fPassword_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        Me.TopMost = My.Settings.TopMost
+    End Sub
+
+    Private Sub bSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bSave.Click
+        ' Nothing is saved until both entries hold the same password.
+        If tPw.Text = "" Then
+            lPass.Text = "The password cannot be empty."
+        ElseIf tPw.Text <> tPw2.Text Then
+            lPass.Text = "The passwords do not match."
+        Else
+            My.Settings.PW = tPw.Text
+            My.Settings.PWTrue = True
+            My.Settings.Save()
+            ' bLimOk_Click saves its session only when this changes.
+            fMain.accepted = True
+            Me.Close()
+            Exit Sub
+        End If
+        lPass.ForeColor = Color.Maroon
+        tPw.SelectAll()
+        tPw.Focus()
+    End Sub
+
+    Private Sub bclose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bclose.Click, bCan.Click
+        Me.Close()
+    End Sub
+
+    Private Sub fMain_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
+        X.Text = e.Location.X
+        Y.Text = e.Location.Y
+        sys.Enabled = False
+        Me.Cursor = Cursors.SizeAll
+    End Sub
+
+    Private Sub fMain_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseUp
+        If sys.Enabled = False Then
+            Me.Cursor = Cursors.Arrow
+            Me.Left = Me.Left + (e.Location.X - X.Text)
+            Me.Top = Me.Top + (e.Location.Y - Y.Text)
+            sys.Enabled = True
+        End If
+    End Sub
+
+End Class
