@@ -253,7 +253,7 @@ Partial Public Class fMain
         Me.Height = 245 : PanelDisplay.BringToFront()
     End Sub
     Private Sub bConfigure_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bConfigure.Click
-        If bLimited.Visible = True Then PanelLimited.BringToFront() Else PanelSchedule.BringToFront()
+        If LimitedOnDisplay() = True Then PanelLimited.BringToFront() Else PanelSchedule.BringToFront()
     End Sub
     Private Sub bOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bOk.Click
         tmrRemain.Stop() : tmrSchedule.Stop()
@@ -297,15 +297,19 @@ Partial Public Class fMain
         forced = True
         RunPower(cmbPower.SelectedIndex)
     End Sub
+    Private Function LimitedOnDisplay() As Boolean
+        ' A schedule runs a timer and can be configured; a limited session is saved for the next
+        ' start or runs without Configure. The indicators can't tell: they read hidden in the tray.
+        Return Not ((tmrRemain.Enabled Or tmrSchedule.Enabled) And bConfigure.Enabled)
+    End Function
     Private Function TaskProtected() As Boolean
-        If bLimited.Visible = True Then Return My.Settings.PWProtected
-        Return bSchedule.Visible And chkPW.Checked
+        If LimitedOnDisplay() = True Then Return My.Settings.PWProtected Else Return chkPW.Checked
     End Function
     Private Sub bStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bStop.Click
         accepted = False
         If TaskProtected() = True Then fPWEnter.Dispose() : fPWEnter.ShowDialog() Else accepted = True
         If accepted = True Then
-            If bLimited.Visible = True Then My.Settings.Limited = False : My.Settings.Save()
+            If LimitedOnDisplay() = True Then My.Settings.Limited = False : My.Settings.Save()
             EndTask()
         End If
     End Sub
