@@ -279,7 +279,10 @@ Public Class SolteNoTests
                                   Next
                                   Return help <> 0
                               End Function, 5000))
-        Process.GetProcessById(help).Kill()
+        ' Its window opens: it is still running a while later.
+        Dim desk As Process = Process.GetProcessById(help)
+        Assert.False(PumpUntil(Function() desk.HasExited, 3000))
+        desk.Kill()
     End Sub
 
     <Fact>
