@@ -19,7 +19,7 @@ Public Class SolteNoTests
     Private Sub Answer(ByVal pw As String)
         OnDialog(Of fPWEnter)(Sub(d)
                                   d.tPw.Text = pw : d.bSave.PerformClick()
-                                  If Not d.IsDisposed Then d.bCan.PerformClick()
+                                  If d.Visible Then d.bCan.PerformClick()
                               End Sub)
     End Sub
 
@@ -40,9 +40,9 @@ Public Class SolteNoTests
         Dim f As fMain = StartSolteNo()
         Dim task As String = Nothing
         OnDialog(Of fConfirm)(Sub(d)
-                               task = d.lTask.Text
-                               d.BYes.PerformClick()
-                           End Sub)
+                                  task = d.lTask.Text
+                                  d.BYes.PerformClick()
+                              End Sub)
         Key(f, Keys.U)
         Assert.True(Ran("shutdown.exe -s -t 00"))
         Assert.Equal("Shutdown", task)
@@ -128,9 +128,9 @@ Public Class SolteNoTests
     Public Sub LimitedSessionRunsOnTheNextStart()
         Dim f As fMain = StartSolteNo()
         OnDialog(Of fLimitedNote)(Sub(d)
-                               d.chkNew.Checked = False
-                               d.bOk.PerformClick()
-                           End Sub)
+                                      d.chkNew.Checked = False
+                                      d.bOk.PerformClick()
+                                  End Sub)
         f.LimitedSesstionsToolStripMenuItem.PerformClick()
         Assert.False(SolteNo.My.Settings.LimitedNote)
         f.DPLimited.Value = Today.AddSeconds(2)
@@ -160,10 +160,10 @@ Public Class SolteNoTests
         Assert.False(SolteNo.My.Settings.Limited Or SolteNo.My.Settings.PWTrue Or f.accepted)
         OnDialog(Of Form)(Sub(d) d.Close(), "Password protected")
         OnDialog(Of fPassword)(Sub(d)
-                               d.tPw.Text = "one"
-                               d.tPw2.Text = "one"
-                               d.bSave.PerformClick()
-                           End Sub)
+                                   d.tPw.Text = "one"
+                                   d.tPw2.Text = "one"
+                                   d.bSave.PerformClick()
+                               End Sub)
         f.bLimOk.PerformClick()
         Assert.True(SolteNo.My.Settings.Limited And SolteNo.My.Settings.PWProtected)
         f = RestartSolteNo()
@@ -181,19 +181,19 @@ Public Class SolteNoTests
     Public Sub PasswordChangesAfterTheCurrentOne()
         Dim f As fMain = StartSolteNo()
         OnDialog(Of fPassword)(Sub(d)
-                               d.tPw.Text = "abc"
-                               d.tPw2.Text = "abc"
-                               d.bSave.PerformClick()
-                           End Sub)
+                                   d.tPw.Text = "abc"
+                                   d.tPw2.Text = "abc"
+                                   d.bSave.PerformClick()
+                               End Sub)
         f.PasswordToolStripMenuItem.PerformClick()
         Assert.Equal("abc", SolteNo.My.Settings.PW)
         Assert.True(SolteNo.My.Settings.PWTrue)
         Answer("abc")
         OnDialog(Of fPassword)(Sub(d)
-                               d.tPw.Text = "xyz"
-                               d.tPw2.Text = "xyz"
-                               d.bSave.PerformClick()
-                           End Sub)
+                                   d.tPw.Text = "xyz"
+                                   d.tPw2.Text = "xyz"
+                                   d.bSave.PerformClick()
+                               End Sub)
         f.PasswordToolStripMenuItem.PerformClick()
         Assert.Equal("xyz", SolteNo.My.Settings.PW)
     End Sub
@@ -213,10 +213,10 @@ Public Class SolteNoTests
         Assert.False(shown)
         Answer("abc")
         OnDialog(Of fSettings)(Sub(d)
-                               d.chkTop.Checked = True
-                               d.nOpacity.Value = 70
-                               d.bOk.PerformClick()
-                           End Sub)
+                                   d.chkTop.Checked = True
+                                   d.nOpacity.Value = 70
+                                   d.bOk.PerformClick()
+                               End Sub)
         f.SettingsToolStripMenuItem.PerformClick()
         Assert.True(SolteNo.My.Settings.TopMost And f.TopMost)
         Assert.Equal(70, SolteNo.My.Settings.Opacity)
@@ -238,9 +238,9 @@ Public Class SolteNoTests
         Dim f As fMain = StartSolteNo()
         Dim shown As String = Nothing
         OnDialog(Of fAbout)(Sub(d)
-                               shown = d.lProduct.Text & d.lVersion.Text & d.lcopyright.Text
-                               d.bOk.PerformClick()
-                           End Sub)
+                                shown = d.lProduct.Text & d.lVersion.Text & d.lcopyright.Text
+                                d.bOk.PerformClick()
+                            End Sub)
         f.AboutToolStripMenuItem.PerformClick()
         Assert.Equal(": Alrotro SwitchBoard: 1.0.0.0Copyright © J. Smith 2010", shown)
     End Sub
@@ -250,15 +250,15 @@ Public Class SolteNoTests
         StartSolteNo()
         SolteNo.My.Settings.WhatsNew = True : SolteNo.My.Settings.Save()
         OnDialog(Of fWhatsNew)(Sub(d)
-                               d.chkNew.Checked = False
-                               d.bOk.PerformClick()
-                           End Sub)
+                                   d.chkNew.Checked = False
+                                   d.bOk.PerformClick()
+                               End Sub)
         Dim f As fMain = RestartSolteNo()
         Assert.True(PumpUntil(Function() Not SolteNo.My.Settings.WhatsNew, 5000))
         OnDialog(Of fWhatsNew)(Sub(d)
-                               d.chkNew.Checked = True
-                               d.bOk.PerformClick()
-                           End Sub)
+                                   d.chkNew.Checked = True
+                                   d.bOk.PerformClick()
+                               End Sub)
         f.ToolStripMenuItem3.PerformClick()
         Assert.True(SolteNo.My.Settings.WhatsNew)
     End Sub
@@ -309,9 +309,9 @@ Public Class SolteNoTests
     Public Sub UserAccountsOpensTheAccountSettings()
         StartSolteNo()
         OnDialog(Of fNoUse)(Sub(d)
-                               d.bUser.PerformClick()
-                               d.bNo.PerformClick()
-                           End Sub)
+                                d.bUser.PerformClick()
+                                d.bNo.PerformClick()
+                            End Sub)
         SolteNo.My.MyProject.Forms.fNoUse.ShowDialog()
         Assert.Matches("^control|Nusrmgr\.cpl", StubCalls())
     End Sub

@@ -44,7 +44,7 @@ Partial Class fPassword
         Me.lPass.Font = New System.Drawing.Font("Calibri", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lPass.Location = New System.Drawing.Point(4, 6)
         Me.lPass.Name = "lPass"
-        Me.lPass.Text = "Please enter the new password twice."
+        Me.lPass.Text = "Enter the new password twice."
         '
         'Label9
         '
