@@ -67,6 +67,10 @@ Public Class SolteNoTests
         OnDialog(Of fNoUse)(Sub(d) d.bOK.PerformClick())
         Key(f, Keys.L)
         Assert.True(Ran("rundll32.exe user32.dll,LockWorkStation"))
+        ' A timed lock passes the caution without asking and keeps it on.
+        f.forced = True
+        f.bLock.PerformClick()
+        Assert.True(SolteNo.My.Settings.NoUseMsg)
     End Sub
 
     <Fact>
@@ -112,6 +116,12 @@ Public Class SolteNoTests
         f.DPRemaining.Value = Today.AddHours(1)
         f.bOk.PerformClick()
         Assert.True(f.bPW.Visible)
+        Answer("wrong")
+        f.bConfigure.PerformClick()
+        Assert.Equal(0, f.PanelBack.Controls.GetChildIndex(f.PanelDisplay))
+        Answer("secret")
+        f.bConfigure.PerformClick()
+        Assert.Equal(0, f.PanelBack.Controls.GetChildIndex(f.PanelSchedule))
         Answer("wrong")
         f.bStop.PerformClick()
         Assert.True(f.tmrRemain.Enabled)
@@ -236,13 +246,15 @@ Public Class SolteNoTests
     <Fact>
     Public Sub AboutShowsTheProduct()
         Dim f As fMain = StartSolteNo()
-        Dim shown As String = Nothing
+        Dim shown As String = Nothing, memory As String = Nothing
         OnDialog(Of fAbout)(Sub(d)
                                 shown = d.lProduct.Text & d.lVersion.Text & d.lcopyright.Text
+                                memory = d.lSize.Text
                                 d.bOk.PerformClick()
                             End Sub)
         f.AboutToolStripMenuItem.PerformClick()
         Assert.Equal(": Alrotro SwitchBoard: 1.0.0.0Copyright © J. Smith 2010", shown)
+        Assert.Matches("[1-9]", memory)
     End Sub
 
     <Fact>

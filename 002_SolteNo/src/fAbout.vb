@@ -17,7 +17,7 @@ Public Class fAbout
         lProduct.Text = ": " + My.Application.Info.ProductName
         lVersion.Text = ": " + (My.Application.Info.Version.ToString)
         lcopyright.Text = My.Application.Info.Copyright
-        Dim num As Double = My.Application.Info.WorkingSet
+        Dim num As Double = Process.GetCurrentProcess().WorkingSet64
         If num < 1024 Then
             lSize.Text = num.ToString
             If lSize.Text.Length > 5 Then
@@ -76,7 +76,7 @@ Public Class fAbout
     End Sub
     'Memory Usage --------------------------------------------------
     Private Sub bSize_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bSize.Click
-        Dim num As Double = My.Application.Info.WorkingSet
+        Dim num As Double = Process.GetCurrentProcess().WorkingSet64
         If num < 1024 Then
             lSize.Text = num.ToString
             If lSize.Text.Length > 5 Then

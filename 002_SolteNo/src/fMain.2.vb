@@ -253,6 +253,9 @@ Partial Public Class fMain
         Me.Height = 245 : PanelDisplay.BringToFront()
     End Sub
     Private Sub bConfigure_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bConfigure.Click
+        accepted = False
+        If TaskProtected() = True Then fPWEnter.Dispose() : fPWEnter.ShowDialog() Else accepted = True
+        If accepted = False Then Exit Sub
         If LimitedOnDisplay() = True Then PanelLimited.BringToFront() Else PanelSchedule.BringToFront()
     End Sub
     Private Sub bOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bOk.Click
@@ -325,7 +328,7 @@ Partial Public Class fMain
         accepted = False
         ' While a protected task runs, the program ends only after the password.
         If TaskProtected() = True And (tmrRemain.Enabled Or tmrSchedule.Enabled) Then fPWEnter.Dispose() : fPWEnter.ShowDialog() Else accepted = True
-        If accepted = True Then Me.Close()
+        If accepted = True Then TrayIcon.Visible = False : Me.Close()
     End Sub
 
 End Class

@@ -10,8 +10,9 @@ Public Class fNoUse
 
         Me.TopMost = My.Settings.TopMost
 
-        ' Resets forced first, then accepts without asking; chkMsg is not yet loaded here, so its
-        ' unchecked default is saved.
+        chkMsg.Checked = My.Settings.NoUseMsg
+
+        ' Resets forced first, then accepts without asking, keeping the saved caution setting.
         If fMain.forced Then
             fMain.forced = False
             bOK_Click(sender, e)
@@ -22,8 +23,6 @@ Public Class fNoUse
 
         Dim i As New Icon(My.Resources.Help, 12, 12)
         bHelp.Image = i.ToBitmap()
-
-        chkMsg.Checked = My.Settings.NoUseMsg
 
     End Sub
 
