@@ -253,9 +253,7 @@ Partial Public Class fMain
         Me.Height = 245 : PanelDisplay.BringToFront()
     End Sub
     Private Sub bConfigure_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bConfigure.Click
-        accepted = False
-        If TaskProtected() = True Then fPWEnter.Dispose() : fPWEnter.ShowDialog() Else accepted = True
-        If accepted = False Then Exit Sub
+        If PasswordAccepted(TaskProtected()) = False Then Exit Sub
         If LimitedOnDisplay() = True Then PanelLimited.BringToFront() Else PanelSchedule.BringToFront()
     End Sub
     Private Sub bOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bOk.Click
@@ -309,9 +307,7 @@ Partial Public Class fMain
         If LimitedOnDisplay() = True Then Return My.Settings.PWProtected Else Return chkPW.Checked
     End Function
     Private Sub bStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bStop.Click
-        accepted = False
-        If TaskProtected() = True Then fPWEnter.Dispose() : fPWEnter.ShowDialog() Else accepted = True
-        If accepted = True Then
+        If PasswordAccepted(TaskProtected()) = True Then
             If LimitedOnDisplay() = True Then My.Settings.Limited = False : My.Settings.Save()
             EndTask()
         End If
@@ -325,10 +321,14 @@ Partial Public Class fMain
         bDeLoad_Click(Nothing, Nothing)
     End Sub
     Private Sub ExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
-        accepted = False
         ' While a protected task runs, the program ends only after the password.
-        If TaskProtected() = True And (tmrRemain.Enabled Or tmrSchedule.Enabled) Then fPWEnter.Dispose() : fPWEnter.ShowDialog() Else accepted = True
-        If accepted = True Then TrayIcon.Visible = False : Me.Close()
+        If PasswordAccepted(TaskProtected() And (tmrRemain.Enabled Or tmrSchedule.Enabled)) = True Then TrayIcon.Visible = False : Me.Close()
     End Sub
+    Private Function PasswordAccepted(ByVal protect As Boolean) As Boolean
+        ' fPWEnter sets accepted only when the right password is entered.
+        accepted = Not protect
+        If protect = True Then fPWEnter.Dispose() : fPWEnter.ShowDialog()
+        Return accepted
+    End Function
 
 End Class
