@@ -70,6 +70,9 @@ Public Class HelpDeskTests
         Assert.Equal({"Main", "Settings"}, desk.ListB.Items.Cast(Of String).OrderBy(Function(s) s))
         desk.ListB.SelectedItem = "Settings"
         Assert.EndsWith("/Settings.htm", web.Last)
+        ' On Windows a new search's Clear drops the selection with this event; Mono's raises none.
+        desk.ListB.SelectedIndex = -1
+        Assert.EndsWith("/Settings.htm", web.Last)
     End Sub
 
     <Fact>

@@ -165,7 +165,8 @@ Public Class fMain
 
     Private Sub ListB_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListB.SelectedIndexChanged
 
-        web.Navigate(currPath + "/" + ListB.SelectedItem + ".htm")
+        ' A new search clears the list, which leaves nothing selected, and the page on show stays.
+        If ListB.SelectedItem IsNot Nothing Then web.Navigate(currPath + "/" + ListB.SelectedItem + ".htm")
 
     End Sub
 
