@@ -13,7 +13,7 @@ Public Class SolteNoTests
     End Sub
 
     Private Sub SetPassword(ByVal pw As String, ByVal protect As Boolean)
-        SolteNo.My.Settings.PW = pw : SolteNo.My.Settings.PWTrue = True : SolteNo.My.Settings.PWProtected = protect : SolteNo.My.Settings.Save()
+        SolteNo.My.Settings.PW = fPassword.PWHash(pw, "") : SolteNo.My.Settings.PWTrue = True : SolteNo.My.Settings.PWProtected = protect : SolteNo.My.Settings.Save()
     End Sub
 
     Private Sub Answer(ByVal pw As String)
@@ -196,7 +196,8 @@ Public Class SolteNoTests
                                    d.bSave.PerformClick()
                                End Sub)
         f.PasswordToolStripMenuItem.PerformClick()
-        Assert.Equal("abc", SolteNo.My.Settings.PW)
+        ' The settings file keeps a salted hash, not the password.
+        Assert.NotEqual("abc", SolteNo.My.Settings.PW)
         Assert.True(SolteNo.My.Settings.PWTrue)
         Answer("abc")
         OnDialog(Of fPassword)(Sub(d)
@@ -205,7 +206,7 @@ Public Class SolteNoTests
                                    d.bSave.PerformClick()
                                End Sub)
         f.PasswordToolStripMenuItem.PerformClick()
-        Assert.Equal("xyz", SolteNo.My.Settings.PW)
+        Assert.Equal(fPassword.PWHash("xyz", SolteNo.My.Settings.PW), SolteNo.My.Settings.PW)
     End Sub
 
     <Fact>

@@ -9,7 +9,7 @@ Public Class fPWEnter
     End Sub
 
     Private Sub bSave_Click(sender As Object, e As EventArgs) Handles bSave.Click
-        If tPw.Text = My.Settings.PW Then
+        If fPassword.PWHash(tPw.Text, My.Settings.PW) = My.Settings.PW Then
             fMain.accepted = True
             bclose_Click(sender, e)
         Else

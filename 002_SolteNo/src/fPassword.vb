@@ -11,7 +11,7 @@ Public Class fPassword
         ElseIf tPw.Text <> tPw2.Text Then
             lPass.Text = "The passwords do not match."
         Else
-            My.Settings.PW = tPw.Text
+            My.Settings.PW = PWHash(tPw.Text, "")
             My.Settings.PWTrue = True
             My.Settings.Save()
             ' bLimOk_Click saves its session only when this changes.
@@ -23,6 +23,16 @@ Public Class fPassword
         tPw.SelectAll()
         tPw.Focus()
     End Sub
+
+    ''' <summary>Hashes a password with the salt that begins kept, or with a new salt when kept holds none,
+    ''' and returns the salt and the hash as My.Settings.PW keeps them.</summary>
+    Friend Shared Function PWHash(ByVal pw As String, ByVal kept As String) As String
+        Dim salt(15) As Byte
+        If kept.Contains(":") Then salt = Convert.FromBase64String(kept.Split(":"c)(0)) Else Security.Cryptography.RandomNumberGenerator.Create().GetBytes(salt)
+        Using hash As New Security.Cryptography.Rfc2898DeriveBytes(pw, salt, 10000, Security.Cryptography.HashAlgorithmName.SHA256)
+            Return Convert.ToBase64String(salt) + ":" + Convert.ToBase64String(hash.GetBytes(32))
+        End Using
+    End Function
 
     Private Sub bclose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bclose.Click, bCan.Click
         Me.Close()
