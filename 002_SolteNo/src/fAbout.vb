@@ -22,18 +22,24 @@ Public Class fAbout
             lSize.Text = num.ToString
             If lSize.Text.Length > 5 Then
                 lSize.Text = ": " + lSize.Text.Remove(5, lSize.Text.Length - 5) + " " + "Bytes"
+            Else
+                lSize.Text = ": " + lSize.Text + " Bytes"
             End If
         ElseIf num < 1048576 Then
             num = num / 1024
             lSize.Text = num.ToString
             If lSize.Text.Length > 5 Then
                 lSize.Text = ": " + lSize.Text.Remove(5, lSize.Text.Length - 5) + " " + "KB"
+            Else
+                lSize.Text = ": " + lSize.Text + " KB"
             End If
         ElseIf num < 1073741824 Then
             num = num / 1048576
             lSize.Text = num.ToString
             If lSize.Text.Length > 5 Then
                 lSize.Text = ": " + lSize.Text.Remove(5, lSize.Text.Length - 5) + " " + "MB"
+            Else
+                lSize.Text = ": " + lSize.Text + " MB"
             End If
         Else
             num = num / 1073741824
@@ -45,6 +51,8 @@ Public Class fAbout
                     lSize.Text = ": " + lSize.Text.Remove(lSize.Text.IndexOf("."), lSize.Text.Length - lSize.Text.IndexOf(".")) + " " + "GB"
 
                 End If
+            Else
+                lSize.Text = ": " + lSize.Text + " GB"
             End If
         End If
 
