@@ -63,7 +63,7 @@ Public Class fAbout
 
     End Sub
     'Form Move -----------------------------------------------------
-    Private Sub fMain_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
+    Private Sub fAbout_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
         X.Text = e.Location.X
         Y.Text = e.Location.Y
         ' The hidden sys button's Enabled state marks that a press on the form started a move.
@@ -71,7 +71,7 @@ Public Class fAbout
         sys.Enabled = False
         Cursor = Cursors.SizeAll
     End Sub
-    Private Sub fMain_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseUp
+    Private Sub fAbout_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseUp
         If sys.Enabled = False Then
             Cursor = Cursors.Arrow
             ' X and Y hold the press point as text, and VB converts them back to numbers here. The

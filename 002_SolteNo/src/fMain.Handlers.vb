@@ -75,7 +75,7 @@ Partial Public Class fMain
     Private Sub OptionsToolStripMenuItem_DropDownOpening(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OptionsToolStripMenuItem.DropDownOpening
     End Sub
 
-    Private Sub tLimited_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tmrStart.Tick
+    Private Sub tmrStart_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tmrStart.Tick
         ' tmrStart is one-shot. bStartLimited_Click does nothing unless a limited session is
         ' saved.
         bStartLimited_Click(sender, e) : tmrStart.Stop()

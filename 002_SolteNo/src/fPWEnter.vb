@@ -34,14 +34,14 @@ Public Class fPWEnter
         End If
     End Sub
 
-    Private Sub fMain_MouseDown(sender As Object, e As MouseEventArgs) Handles Me.MouseDown
+    Private Sub fPWEnter_MouseDown(sender As Object, e As MouseEventArgs) Handles Me.MouseDown
         Me.X.Text = e.Location.X
         Me.Y.Text = e.Location.Y
         Me.sys.Enabled = False
         Me.Cursor = Cursors.SizeAll
     End Sub
 
-    Private Sub fMain_MouseUp(sender As Object, e As MouseEventArgs) Handles Me.MouseUp
+    Private Sub fPWEnter_MouseUp(sender As Object, e As MouseEventArgs) Handles Me.MouseUp
         If Me.sys.Enabled = False Then
             Me.Cursor = Cursors.Arrow
             Me.Left = Me.Left + (e.Location.X - Me.X.Text)
