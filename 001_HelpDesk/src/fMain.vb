@@ -143,12 +143,11 @@ Public Class fMain
 
         ListB.Items.Clear()
         ListB.Enabled = True
-        For Each allFiles As String In My.Computer.FileSystem.GetFiles(currPath, FileIO.SearchOption.SearchTopLevelOnly, "*.htm")
+        For Each page As String In My.Computer.FileSystem.GetFiles(currPath, FileIO.SearchOption.SearchTopLevelOnly, "*.htm")
             ' The whole file, markup included, is compared in lower case.
-            Dim shortFilename As String = My.Computer.FileSystem.ReadAllText(allFiles)
-            shortFilename = shortFilename.ToLower
-            If shortFilename.Contains(tFind.Text.ToLower) Then
-                Dim filename As String = My.Computer.FileSystem.GetFileInfo(allFiles).Name
+            Dim content As String = My.Computer.FileSystem.ReadAllText(page).ToLower
+            If content.Contains(tFind.Text.ToLower) Then
+                Dim filename As String = My.Computer.FileSystem.GetFileInfo(page).Name
                 ' Drops ".htm", so "FAQ.htm" shows as "FAQ". This is rebuilt when an item is
                 ' selected.
                 filename = filename.Remove(filename.Length - 4, 4)

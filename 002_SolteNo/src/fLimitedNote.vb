@@ -24,13 +24,11 @@ Public Class fLimitedNote
             Me.Left = fMain.Left + fMain.Width + 10
         End If
 
-        Dim imgListIcon As New System.Drawing.Icon _
-        (My.Resources.OK, 3, 3)
+        Dim okIcon As New System.Drawing.Icon(My.Resources.OK, 3, 3)
 
-        bOk.Image = imgListIcon.ToBitmap
+        bOk.Image = okIcon.ToBitmap
 
-        Dim helpIcon As New System.Drawing.Icon _
-         (My.Resources.Help, 12, 12)
+        Dim helpIcon As New System.Drawing.Icon(My.Resources.Help, 12, 12)
         bhelp.Image = helpIcon.ToBitmap
 
         TopMost = My.Settings.TopMost

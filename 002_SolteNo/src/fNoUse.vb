@@ -18,11 +18,11 @@ Public Class fNoUse
             bOK_Click(sender, e)
         End If
 
-        Dim icon As New Icon(My.Resources.OK, 3, 3)
-        bOK.Image = icon.ToBitmap()
+        Dim okIcon As New Icon(My.Resources.OK, 3, 3)
+        bOK.Image = okIcon.ToBitmap()
 
-        Dim i As New Icon(My.Resources.Help, 12, 12)
-        bHelp.Image = i.ToBitmap()
+        Dim helpIcon As New Icon(My.Resources.Help, 12, 12)
+        bHelp.Image = helpIcon.ToBitmap()
 
     End Sub
 

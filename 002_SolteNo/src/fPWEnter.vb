@@ -25,8 +25,8 @@ Public Class fPWEnter
     Private Sub fPWEnter_Load(sender As Object, e As EventArgs) Handles Me.Load
         Me.TopMost = My.Settings.TopMost
 
-        Dim dummyIcon As New System.Drawing.Icon(My.Resources.OK, 3, 3)
-        bSave.Image = dummyIcon.ToBitmap
+        Dim okIcon As New System.Drawing.Icon(My.Resources.OK, 3, 3)
+        bSave.Image = okIcon.ToBitmap
 
         If My.Settings.PWTrue = False Then
             fMain.accepted = True

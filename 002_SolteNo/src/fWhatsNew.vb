@@ -3,8 +3,8 @@ Public Class fWhatsNew
     Private Sub fWhatsNew_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         chkNew.Checked = My.Settings.WhatsNew
         TopMost = My.Settings.TopMost
-        Dim imgListIcon As New System.Drawing.Icon(My.Resources.OK, 3, 3)
-        bOk.Image = imgListIcon.ToBitmap
+        Dim okIcon As New System.Drawing.Icon(My.Resources.OK, 3, 3)
+        bOk.Image = okIcon.ToBitmap
         ' The page ships with the Help Desk.
         w.Navigate(fMain.currPath & "\Help Desk\WhatsNew.htm")
     End Sub
