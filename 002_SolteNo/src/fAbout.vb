@@ -15,7 +15,7 @@ Public Class fAbout
         bOk.Image = Ico.ToBitmap
         lDes.Text = My.Application.Info.Description
         lProduct.Text = ": " + My.Application.Info.ProductName
-        lVersion.Text = ": " + (My.Application.Info.Version.ToString)
+        lVersion.Text = ": " + My.Application.Info.Version.ToString
         lcopyright.Text = My.Application.Info.Copyright
         Dim num As Double = Process.GetCurrentProcess().WorkingSet64
         If num < 1024 Then
@@ -57,9 +57,7 @@ Public Class fAbout
         End If
 
         'apply icon
-        Dim myIcon As Icon
-        myIcon = Icon.ExtractAssociatedIcon(Application.ExecutablePath)
-        pIcon.BackgroundImage = myIcon.ToBitmap
+        pIcon.BackgroundImage = Icon.ExtractAssociatedIcon(Application.ExecutablePath).ToBitmap
 
     End Sub
     'Form Move -----------------------------------------------------

@@ -6,11 +6,7 @@ Public Class fLimitedNote
 
     Private Sub fLimitedNote_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         chkNew.Checked = My.Settings.LimitedNote
-        Dim PDir As String
-
-        PDir = My.Computer.FileSystem.GetParentPath(Application.ExecutablePath)
-
-        w.Navigate(PDir & "\Limited.htm")
+        w.Navigate(My.Computer.FileSystem.GetParentPath(Application.ExecutablePath) & "\Limited.htm")
 
         Dim MX As Integer
 
@@ -18,7 +14,7 @@ Public Class fLimitedNote
 
         ' If the main window's centre is right of screen middle, the note goes 10 pixels to its
         ' left, otherwise 10 to its right. Top is left as set by CenterScreen.
-        If fMain.Left + (fMain.Width) / 2 > MX Then
+        If fMain.Left + fMain.Width / 2 > MX Then
             Me.Left = fMain.Left - Me.Width - 10
         Else
             Me.Left = fMain.Left + fMain.Width + 10
@@ -61,9 +57,7 @@ Public Class fLimitedNote
     End Sub
 
     Private Sub bReload_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bReload.Click
-        Dim PDir As String
-        PDir = My.Computer.FileSystem.GetParentPath(Application.ExecutablePath)
-        w.Navigate(PDir & "\Limited.htm")
+        w.Navigate(My.Computer.FileSystem.GetParentPath(Application.ExecutablePath) & "\Limited.htm")
     End Sub
 
     Private Sub bOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bOk.Click

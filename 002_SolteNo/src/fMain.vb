@@ -38,7 +38,6 @@ Partial Public Class fMain
     Friend accepted As Boolean = False
     Friend forced As Boolean = False
     Private tomorow As Boolean = False
-    Private p As Integer = 0
     ''' <summary>
     ''' Application.StartupPath is the folder of the executable, not the current directory, so this
     ''' stays the same whatever the working directory is. Field initializers run before the
