@@ -17,8 +17,7 @@ Public Class fMain
             If arg = "/Main" Then
                 web.Navigate(currPath & "\Main.htm")
             ElseIf arg = "/Search" Then
-                ' Index 1 is the Search tab.
-                tabC.SelectedIndex = 1
+                tabC.SelectedTab = tabSearch
             ElseIf arg = "/About" Then
                 web.Navigate(currPath & "\About.htm")
             ElseIf arg = "/Start" Then
@@ -171,7 +170,7 @@ Public Class fMain
 
     Private Sub tabC_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tabC.SelectedIndexChanged
 
-        If tabC.SelectedIndex = 1 Then
+        If tabC.SelectedTab Is tabSearch Then
             tFind.Focus()
         End If
 
